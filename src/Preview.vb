@@ -171,7 +171,10 @@ Public Class preview
     End Sub
 
     Private Sub flipbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipHbutt.Click
-        screenpic.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
+        ' The mirrors are made of turns: Mono's GDI+ loses a plain flip of a picture once it has
+        ' been shown. Turning 270° and then 90° with a flip of X gives a horizontal flip.
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
         re()
     End Sub
 
@@ -251,7 +254,8 @@ Public Class preview
     End Sub
 
     Private Sub flipbutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipHbutt.DoubleClick
-        screenpic.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
         re()
     End Sub
 
@@ -339,13 +343,15 @@ Public Class preview
     End Sub
 
     Private Sub flipVbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipVbutt.Click
-        ' Rotating 180° and then flipping X gives the same result as a vertical flip.
-        screenpic.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
+        ' Turning 90° twice and then flipping X gives a vertical flip.
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
         re()
     End Sub
 
     Private Sub flipVbutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipVbutt.DoubleClick
-        screenpic.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+        screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
         re()
     End Sub
 
@@ -381,10 +387,12 @@ Public Class preview
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
                 re()
             Case Keys.Shift Or Keys.H
-                screenpic.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
+                screenpic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
+                screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
                 re()
             Case Keys.Shift Or Keys.V
-                screenpic.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
+                screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+                screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
                 re()
         End Select
     End Function
