@@ -10,6 +10,17 @@ Imports System.Threading
 Friend Module Ui
     Private context As SynchronizationContext
 
+    ''' <summary>
+    ''' Where Mono keeps the settings: a new folder each run, as on a machine where the program has
+    ''' never run.
+    ''' </summary>
+    Friend ReadOnly SettingsHome As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+
+    Sub New()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", SettingsHome)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", SettingsHome)
+    End Sub
+
     Private Sub Start()
         Dim ready As New ManualResetEventSlim()
         Dim loopThread As New Thread(
@@ -48,9 +59,49 @@ Friend Module Ui
         Return result
     End Function
 
-    ''' <summary>Raises Click on a control, as a mouse click does.</summary>
+    ''' <summary>Waits until the condition holds on the forms' thread, 10 s at most.</summary>
+    Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim deadline = Date.Now.AddSeconds(10)
+        Do Until [Get](condition)
+            If Date.Now > deadline Then Throw New TimeoutException("Waited in vain")
+            Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Calls the protected method through which Windows Forms raises an event or hands on a key or
+    ''' message, such as OnClick, OnMouseDown, ProcessDialogKey or WndProc.
+    ''' </summary>
+    Function Raise(ByVal target As Object, ByVal method As String, ByVal ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(target, args)
+    End Function
+
     Sub Click(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The text of the last dialog that Answer answered.</summary>
+    Property LastMessage As String
+
+    ''' <summary>
+    ''' Answers the next modal dialog, once it opens, with the button of that text; fill, if
+    ''' given, fills the dialog first.
+    ''' </summary>
+    Sub Answer(ByVal button As String, Optional ByVal fill As Action(Of Form) = Nothing)
+        Run(Sub()
+                Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler poll.Tick,
+                    Sub()
+                        Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                        If dialog Is Nothing Then Return
+                        poll.Dispose()
+                        Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                        LastMessage = If(message Is Nothing, dialog.Text, CStr(message.GetValue(dialog)))
+                        If fill IsNot Nothing Then fill(dialog)
+                        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                    End Sub
+                poll.Start()
+            End Sub)
     End Sub
 
     ReadOnly Property Forms As Light_Shutter.My.MyProject.MyForms
@@ -58,4 +109,25 @@ Friend Module Ui
             Return Light_Shutter.My.MyProject.Forms
         End Get
     End Property
+
+    ReadOnly Property Settings As Light_Shutter.My.MySettings
+        Get
+            Return Light_Shutter.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>Drops the forms of an earlier test and shows a new main window.</summary>
+    Function FreshMain() As Light_Shutter.Mainpage
+        Run(Sub()
+                Forms.Mainpage = Nothing
+                Forms.preview = Nothing
+                Forms.counter = Nothing
+                Forms.setting = Nothing
+                Forms.Hotkey_capture = Nothing
+                Forms.before_close = Nothing
+                Forms.modern_ads = Nothing
+                Forms.Mainpage.Show()
+            End Sub)
+        Return [Get](Function() Forms.Mainpage)
+    End Function
 End Module
