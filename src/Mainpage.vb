@@ -349,6 +349,9 @@ Public Class Mainpage
         ' is 81, the virtual-key code for Q. A return of 0 means the registration failed, for
         ' example when another program already holds Alt+Q.
         result = RegisterHotKey(Me.Handle, 1, KEY_ALT, Asc("Q"))
+        If My.Settings.autoupdate = "True" Then
+            CheckForUpdates()
+        End If
 
     End Sub
     ''' <summary>
@@ -386,12 +389,13 @@ Public Class Mainpage
             MsgBox("Sorry! Your internet is not connected. Please connect to the internet before check for updates.", MsgBoxStyle.Exclamation, "Light Shutter: Updater")
         Else
             Try
-                Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://updates.example/light_shutter_updater.txt"), HttpWebRequest)
+                Dim request As HttpWebRequest = DirectCast(WebRequest.Create(My.Settings.updateurl), HttpWebRequest)
                 ' GetResponse throws on a failed request or a non-success status. The empty Catch
                 ' then ends the check with no message.
                 Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                 Dim newestversion As String = sr.ReadToEnd()
+                newversion.Text = newestversion
                 Dim currentversion As String = Application.ProductVersion
                 sr.Close()
                 ' The versions are compared as strings. The server text must use the same dotted

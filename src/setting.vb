@@ -58,10 +58,11 @@ Public Class setting
         Else
             ' Any request, response or read failure ends silently with no message.
             Try
-                Dim req As HttpWebRequest = WebRequest.Create("https://dl.dropbox.com/s/UPDATE_FILE_ID_PLACEHOLDER/light_shutter_updater.txt")
+                Dim req As HttpWebRequest = WebRequest.Create(My.Settings.updateurl)
                 Dim res As HttpWebResponse = req.GetResponse()
                 Dim reader As StreamReader = New StreamReader(res.GetResponseStream)
                 Dim newversion As String = reader.ReadToEnd()
+                Mainpage.newversion.Text = newversion
                 Dim currentversion As String = Application.ProductVersion
                 reader.Close()
                 If newversion > currentversion Then

@@ -91,6 +91,18 @@ Namespace My
                 Me("autoupdate") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/light_shutter_updater.txt")>  _
+        Public Property updateurl() As String
+            Get
+                Return CType(Me("updateurl"),String)
+            End Get
+            Set
+                Me("updateurl") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
