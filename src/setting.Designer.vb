@@ -243,8 +243,6 @@ Partial Class setting
         'autoupdate_check
         '
         Me.autoupdate_check.AutoSize = True
-        Me.autoupdate_check.Checked = True
-        Me.autoupdate_check.CheckState = System.Windows.Forms.CheckState.Checked
         Me.autoupdate_check.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.autoupdate_check.Location = New System.Drawing.Point(48, 43)
         Me.autoupdate_check.Name = "autoupdate_check"
