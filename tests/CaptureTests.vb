@@ -33,7 +33,7 @@ Public Class CaptureTests
         Ui.Run(Sub()
                    main.numbox.Text = "2"
                    Ui.Click(main.capbutt)
-                   Ui.Raise(Ui.Forms.counter.cancellink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Ui.Forms.counter.cancellink.Links(0)))
+                   Ui.ClickLink(Ui.Forms.counter.cancellink)
                End Sub)
         Assert.True(Ui.Get(Function() main.Visible))
         Assert.False(Ui.Get(Function() main.countdown.Enabled))

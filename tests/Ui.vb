@@ -92,7 +92,7 @@ Friend Module Ui
                 Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler poll.Tick,
                     Sub()
-                        Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                        Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Controls.OfType(Of Button)().Any(Function(b) b.Text = button))
                         If dialog Is Nothing Then Return
                         poll.Dispose()
                         Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -116,8 +116,9 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Drops the forms of an earlier test and shows a new main window.</summary>
-    Function FreshMain() As Light_Shutter.Mainpage
+    ''' <summary>Drops the forms of an earlier test and shows a new main window; autoupdate is the setting it starts with.</summary>
+    Function FreshMain(Optional ByVal autoupdate As String = "False") As Light_Shutter.Mainpage
+        Settings.autoupdate = autoupdate
         Run(Sub()
                 Forms.Mainpage = Nothing
                 Forms.preview = Nothing
@@ -130,4 +131,15 @@ Friend Module Ui
             End Sub)
         Return [Get](Function() Forms.Mainpage)
     End Function
+
+    Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
+
+    Sub ClickLink(ByVal label As LinkLabel)
+        Raise(label, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
+    End Sub
 End Module

@@ -57,9 +57,8 @@ Public Class WindowTests
 
     <Fact>
     Sub SettingsAndContact_OpenTheSettingsWindowOnTheirTab()
-        Dim link = Sub(label As LinkLabel) Ui.Raise(label, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
         Dim ways As New Dictionary(Of Action, Integer) From {
-            {Sub() link(main.morelink), 0}, {Sub() link(main.creditlink), 1},
+            {Sub() Ui.ClickLink(main.morelink), 0}, {Sub() Ui.ClickLink(main.creditlink), 1},
             {Sub() main.Settings_con.PerformClick(), 0}, {Sub() main.Abouts_con.PerformClick(), 1}}
         For Each way In ways
             Ui.Run(Sub()
