@@ -57,8 +57,8 @@ Public Class Mainpage
             Hotkey_capture.Show()
             Hotkey_capture.Focus()
         Else
-            ' The window is hidden rather than closed, so FormClosing, and with it the hotkey
-            ' release, does not run on this path.
+            ' The window is hidden rather than closed; before_close closes it when it closes
+            ' itself, and FormClosing then releases the hotkey.
             Me.Hide()
             before_close.Show()
         End If
