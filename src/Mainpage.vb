@@ -177,11 +177,14 @@ Public Class Mainpage
 
     Private Sub countdown_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles countdown.Tick
         ' The tray icon and counter are removed before the capture, and this window is shown only
-        ' afterwards, so none of them appear in the image.
+        ' afterwards, so none of them appear in the image. DoEvents sends the removal to the screen,
+        ' and the pause lets a window manager take the counter's frame away too.
         If time = 0 Then
             countdown.Stop()
             noty.Visible = False
             counter.Close()
+            Application.DoEvents()
+            Threading.Thread.Sleep(100)
             takescreenshot()
             Me.Show()
             noty.Text = "Light Shutter"
