@@ -549,8 +549,10 @@ Public Class Mainpage
     Private Sub Mainpage_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         Dim result As Integer
         ' This releases the id 1 hotkey registered in Mainpage_Load. It has to run while Handle is
-        ' still valid.
+        ' still valid. The tray icon is hidden too, as Mono cannot remove a shown one once it has
+        ' closed its connection to the display.
         result = UnregisterHotKey(Me.Handle, 1)
+        noty.Visible = False
     End Sub
 #End Region
 End Class
