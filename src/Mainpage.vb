@@ -166,6 +166,8 @@ Public Class Mainpage
             scr.CopyFromScreen(s.X, s.Y, 0, 0, s.Size, CopyPixelOperation.SourceCopy)
             preview.Show()
             preview.screenpic.Image = (b)
+            ' A new capture counts as unsaved, even in a preview whose last picture was saved.
+            preview.re()
             preview.Focus()
             ' Any failure here, including ActiveForm being Nothing when no form of the app is
             ' active, is swallowed without a message.

@@ -26,7 +26,8 @@ Public Class preview
     Dim cropWidth As Integer 'height & width of the drawn rectangle
     Dim cropHeight As Integer
     ''' <summary>
-    ''' 0 means not saved yet. Only save() changes it, and only to 1.
+    ''' 0 means not saved since the capture or the last edit. save() sets it to 1, and each edit,
+    ''' through re(), back to 0.
     ''' </summary>
     Dim savecheck As Integer = 0
     ''' <summary>
@@ -66,9 +67,10 @@ Public Class preview
     ''' <summary>
     ''' Fits the picture box to the current image after an edit. A 90° turn swaps the sides, so an
     ''' 800x600 shot becomes 600x800 and the box must follow for the area panel's scrollbars to
-    ''' cover it.
+    ''' cover it. The changed picture counts as unsaved.
     ''' </summary>
     Public Sub re()
+        savecheck = 0
         screenpic.Refresh()
         screenpic.Width = screenpic.Image.Width
         screenpic.Height = screenpic.Image.Height

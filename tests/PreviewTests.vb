@@ -47,6 +47,19 @@ Public Class PreviewTests
         Ui.Run(Sub() Ui.Raise(view, "ProcessDialogKey", keys))
     End Sub
 
+    ''' <summary>
+    ''' Answers the next save dialog with the file, as the type at that place in its list; then,
+    ''' if given, the dialog that follows with the button after.
+    ''' </summary>
+    Private Sub SaveTo(ByVal file As String, Optional ByVal type As Integer = 1, Optional ByVal after As String = Nothing)
+        Ui.Answer("Save", Sub(dialog)
+                              For Each box In dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox))
+                                  If box.DropDownStyle = ComboBoxStyle.DropDownList Then box.SelectedIndex = type Else box.Text = file
+                              Next
+                              If after IsNot Nothing Then Ui.Answer(after)
+                          End Sub)
+    End Sub
+
     <Fact>
     Sub DragAnsweredYes_CropsToTheRegion()
         Drag("Yes")
@@ -110,12 +123,7 @@ Public Class PreviewTests
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Dim names = {"shot.jpg", "shot.png", "shot.bmp", "shot.gif", "shot.tiff", "any.bmp"}
         For i = 0 To names.Length - 1
-            Dim file = Path.Combine(folder, names(i)), type = i
-            Ui.Answer("Save", Sub(dialog)
-                                  For Each box In dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox))
-                                      If box.DropDownStyle = ComboBoxStyle.DropDownList Then box.SelectedIndex = type Else box.Text = file
-                                  Next
-                              End Sub)
+            SaveTo(Path.Combine(folder, names(i)), i)
             Ui.Run(Sub() Ui.Click(view.savebutt))
         Next
         Dim start = Function(name As String) IO.File.ReadAllBytes(Path.Combine(folder, name)).Take(4).ToArray()
@@ -138,6 +146,24 @@ Public Class PreviewTests
         Assert.Equal("Do you want to save this Screenshot before?", Ui.LastMessage)
         Assert.True(Ui.Get(Function() view.Visible))
         Ui.Answer("No")
+        Ui.Run(Sub() view.Close())
+        Assert.True(Ui.Get(Function() view.IsDisposed))
+    End Sub
+
+    <Fact>
+    Sub ChangesAfterASave_AreAskedAboutOnClose()
+        Dim file = Function() Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+        For Each change As Action In {Sub() Ui.Click(view.rotatebutt), Sub() Ui.Forms.Mainpage.takescreenshot()}
+            SaveTo(file())
+            Ui.Run(Sub() Ui.Click(view.savebutt))
+            Ui.Run(change)
+            Ui.LastMessage = Nothing
+            Ui.Answer("Cancel")
+            Ui.Run(Sub() view.Close())
+            Assert.Equal("Do you want to save this Screenshot before?", Ui.LastMessage)
+        Next
+        SaveTo(file())
+        Ui.Run(Sub() Ui.Click(view.savebutt))
         Ui.Run(Sub() view.Close())
         Assert.True(Ui.Get(Function() view.IsDisposed))
     End Sub
