@@ -101,10 +101,12 @@ Public Class preview
                     screenpic.Image.Save(save_Renamer.FileName, Imaging.ImageFormat.Png)
                 End If
                 ' Reached only after the dialog returns OK and the write does not throw. If Save
-                ' throws, this line is skipped and the picture still counts as unsaved.
+                ' throws, this line is skipped, the picture still counts as unsaved and the error
+                ' is shown.
                 savecheck = 1
             End If
         Catch ex As Exception
+            MsgBox("The screenshot could not be saved. " & ex.Message, MsgBoxStyle.Critical, "Light Shutter: Preview Screenshot")
         End Try
     End Sub
     Public Sub crop()
@@ -139,12 +141,13 @@ Public Class preview
     End Sub
 
     Private Sub preview_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' savecheck is 0 until the first completed save. Choosing Cancel keeps the window open,
-        ' and choosing No closes it without saving.
+        ' savecheck is 0 while the picture is unsaved. Choosing Cancel, or Yes and then a save
+        ' that is cancelled or fails, keeps the window open; choosing No closes it without saving.
         If savecheck = 0 Then
             Dim response = MsgBox("Do you want to save this Screenshot before?", MsgBoxStyle.YesNoCancel, "Light Shutter: Preview Screenshot")
             If response = MsgBoxResult.Yes Then
                 save()
+                If savecheck = 0 Then e.Cancel = True
             ElseIf response = MsgBoxResult.Cancel Then
                 e.Cancel = True
             End If

@@ -137,6 +137,10 @@ Public Class PreviewTests
         Dim jpeg = IO.File.ReadAllBytes(Path.Combine(folder, "shot.jpg"))
         Dim table = Enumerable.Range(0, jpeg.Length - 1).First(Function(k) jpeg(k) = &HFF AndAlso jpeg(k + 1) = &HDB)
         Assert.All(jpeg.Skip(table + 5).Take(64), Sub(entry) Assert.Equal(CByte(1), entry))
+        ' Nothing can be written in /proc, not even by root: the failure is told.
+        SaveTo("/proc/shot.png", after:="OK")
+        Ui.Run(Sub() Ui.Click(view.savebutt))
+        Assert.StartsWith("The screenshot could not be saved.", Ui.LastMessage)
     End Sub
 
     <Fact>
@@ -144,6 +148,10 @@ Public Class PreviewTests
         Ui.Answer("Cancel")
         Ui.Run(Sub() view.Close())
         Assert.Equal("Do you want to save this Screenshot before?", Ui.LastMessage)
+        Assert.True(Ui.Get(Function() view.Visible))
+        Ui.Answer("Yes", Sub(question) Ui.Answer("Cancel"))
+        Ui.Run(Sub() view.Close())
+        Assert.Equal("Save image", Ui.LastMessage)
         Assert.True(Ui.Get(Function() view.Visible))
         Ui.Answer("No")
         Ui.Run(Sub() view.Close())

@@ -9,6 +9,7 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
     Private context As SynchronizationContext
+    Private loopThread As Thread
 
     ''' <summary>
     ''' Where Mono keeps the settings: a new folder each run, as on a machine where the program has
@@ -23,7 +24,7 @@ Friend Module Ui
 
     Private Sub Start()
         Dim ready As New ManualResetEventSlim()
-        Dim loopThread As New Thread(
+        loopThread = New Thread(
             Sub()
                 context = New WindowsFormsSynchronizationContext()
                 ready.Set()
@@ -35,8 +36,12 @@ Friend Module Ui
         ready.Wait()
     End Sub
 
-    ''' <summary>Runs the action on the forms' thread and waits for it, 30 s at most.</summary>
+    ''' <summary>
+    ''' Runs the action on the forms' thread and waits for it, 30 s at most; on that thread, as
+    ''' from a dialog's fill, it runs at once.
+    ''' </summary>
     Sub Run(ByVal action As Action)
+        If Thread.CurrentThread Is loopThread Then action() : Return
         If context Is Nothing Then Start()
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim()
