@@ -403,10 +403,9 @@ Public Class Mainpage
                 newversion.Text = newestversion
                 Dim currentversion As String = Application.ProductVersion
                 sr.Close()
-                ' The versions are compared as strings. The server text must use the same dotted
-                ' form as ProductVersion, with no trailing line break, for an equal version to
-                ' count as the latest.
-                If newestversion > currentversion Then
+                ' The versions are compared by their numbers, so 2.10 is above 2.9; a line break
+                ' around the server text does not count.
+                If New Version(newestversion.Trim()) > New Version(currentversion) Then
                     Dim yes As MsgBoxResult = MsgBox("The new version of Light Shutter is available. Do you want to update now?", MsgBoxStyle.YesNo, "Light Shutter: Updater")
                     If yes = vbYes Then
                         Process.Start("http://blog.example/p/light-shutter.html")

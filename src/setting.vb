@@ -65,7 +65,8 @@ Public Class setting
                 Mainpage.newversion.Text = newversion
                 Dim currentversion As String = Application.ProductVersion
                 reader.Close()
-                If newversion > currentversion Then
+                ' Compared by their numbers, with no line break around the server text.
+                If New Version(newversion.Trim()) > New Version(currentversion) Then
                     If MsgBox("The new version of Light Shutter is available. Do you want to update now?", 4, "Light Shutter: Updater") = MsgBoxResult.Yes Then
                         Process.Start("http://devstudio.example/p/light-shutter.html")
                     End If

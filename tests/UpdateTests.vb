@@ -74,6 +74,21 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Sub Versions_CompareByTheirNumbers()
+        Dim main = Ui.FreshMain()
+        Ui.Run(Sub() Ui.Forms.setting.Show())
+        For Each userAction As Action In {Sub() Ui.ClickLink(main.updatelink), Sub() Ui.Forms.setting.update_butt.PerformClick()}
+            ' 10 is above 2, though "1" sorts before "2"; a closing line break is no part of the version.
+            served = "10.0.0.0"
+            Check("No", userAction)
+            Assert.Equal(Question, Ui.LastMessage)
+            served = "2.0.0.0" & vbLf
+            Check("OK", userAction)
+            Assert.Equal(Latest, Ui.LastMessage)
+        Next
+    End Sub
+
+    <Fact>
     Sub NothingListening_NoMessageAndTheLabelStays()
         Dim main = Ui.FreshMain()
         Ui.Settings.updateurl = "http://127.0.0.1:" & Ui.FreePort() & "/light_shutter_updater.txt"
