@@ -149,8 +149,9 @@ Public Class Mainpage
         counter.Show()
         ' Shows seconds again, so a time of 25 displays 2.5.
         counter.countbox.Text = Val(time / 10)
-        ' Each tick removes one tenth. The Designer leaves Interval at the Timer default of 100
-        ' ms, but any Interval set by ProcessDialogKey stays in effect for later countdowns.
+        ' Each tick removes one tenth, so the Interval goes back to 100 ms after Enter's single
+        ' tick set by ProcessDialogKey.
+        countdown.Interval = 100
         countdown.Start()
     End Sub
     Private Sub capbutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles caplab.Click, capbutt.Click

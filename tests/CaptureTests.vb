@@ -50,6 +50,10 @@ Public Class CaptureTests
         Assert.Equal(1000, Ui.Get(Function() main.countdown.Interval))
         Ui.WaitFor(Function() Preview() IsNot Nothing AndAlso main.Visible)
         AssertCaptureOfThePrimaryScreen()
+        ' A countdown after it counts in tenths again.
+        Ui.Run(Sub() Ui.Click(main.capbutt))
+        Assert.Equal(100, Ui.Get(Function() main.countdown.Interval))
+        Ui.Run(Sub() Ui.ClickLink(Ui.Forms.counter.cancellink))
     End Sub
 
     <Fact>
