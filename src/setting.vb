@@ -34,10 +34,13 @@ Public Class setting
         My.Settings.winstartup = winstartup_check.Checked.ToString
         If winstartup_check.Checked = True Then
             Try
-                ' Needs write access to the machine-wide Run key; any failure, including a missing
-                ' key, is ignored while the setting stays saved.
+                ' Needs write access to the machine-wide Run key; on any failure, including a
+                ' missing key, the box is unticked, which saves the setting as off, and the user
+                ' is told.
                 My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
             Catch ex As Exception
+                winstartup_check.Checked = False
+                MsgBox("Light Shutter could not be set to start with the system. " & ex.Message, MsgBoxStyle.Exclamation, "Light Shutter")
             End Try
         Else
             Try

@@ -4,7 +4,11 @@ Public Class SettingsTests
 
     Private ReadOnly page As setting
 
+    ''' <summary>The key exists on every Windows machine; Mono's registry starts without it.</summary>
+    Private ReadOnly runKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
+
     Sub New()
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(runKey)
         Ui.FreshMain()
         page = Ui.Get(Function()
                           Ui.Forms.setting.Show()
@@ -47,8 +51,7 @@ Public Class SettingsTests
 
     <Fact>
     Sub RunAtStartup_WritesAndDeletesTheRunEntry()
-        ' The key exists on every Windows machine; Mono's registry starts without it.
-        Dim run = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        Dim run = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(runKey)
         Ui.Run(Sub()
                    page.winstartup_check.Checked = False
                    page.winstartup_check.Checked = True
@@ -56,6 +59,14 @@ Public Class SettingsTests
         Assert.Equal(Application.ExecutablePath, run.GetValue("Light Shutter"))
         Ui.Run(Sub() page.winstartup_check.Checked = False)
         Assert.Null(run.GetValue("Light Shutter"))
+        ' Where the entry cannot be written, the box does not stay ticked and the user is told.
+        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(runKey)
+        Ui.LastMessage = Nothing
+        Ui.Answer("OK")
+        Ui.Run(Sub() page.winstartup_check.Checked = True)
+        Assert.NotNull(Ui.LastMessage)
+        Assert.False(Ui.Get(Function() page.winstartup_check.Checked))
+        Assert.Equal("False", Ui.Settings.winstartup)
     End Sub
 
     <Fact>
