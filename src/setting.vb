@@ -59,7 +59,7 @@ Public Class setting
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("Sorry! Your internet is not connected. Please connect to the internet before check for updates.", MsgBoxStyle.Exclamation, "Light Shutter: Updater")
         Else
-            ' Any request, response or read failure ends silently with no message.
+            ' Any request, response or read failure is shown in a message.
             Try
                 Dim req As HttpWebRequest = WebRequest.Create(My.Settings.updateurl)
                 Dim res As HttpWebResponse = req.GetResponse()
@@ -77,6 +77,7 @@ Public Class setting
                     MsgBox("You already use the latest version now. Thanks for keeping up-to-date!", 64, "Light Shutter: Updater")
                 End If
             Catch ex As Exception
+                MsgBox("Could not check for updates. " & ex.Message, MsgBoxStyle.Exclamation, "Light Shutter: Updater")
             End Try
         End If
     End Sub
