@@ -132,14 +132,14 @@ Public Class Mainpage
             time = max
         Else
             Try
-                ' Seconds become tenths, so 2.5 gives 25. A value too large for Integer throws,
-                ' and the messages are shown before the countdown starts with the previous time
-                ' and max.
+                ' Seconds become tenths, so 2.5 gives 25. A value too large for Integer throws;
+                ' the messages are shown and no countdown starts.
                 max = (a * 10)
                 time = max
             Catch ex As Exception
                 MsgBox(ex.ToString)
                 MsgBox("Please put the number in the Time box", MsgBoxStyle.Critical, "Error!")
+                Exit Sub
             End Try
 
         End If
