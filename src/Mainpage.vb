@@ -431,8 +431,8 @@ Public Class Mainpage
     Public Declare Function UnregisterHotKey Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal id As Int32) As Int32
     ''' <summary>
     ''' Enter sets a single tick of a seconds and reuses the current time value. With time at 0,
-    ''' numbox 3 means a 3000 ms wait, then a capture. With no Return statement the function returns
-    ''' False, so the key is not marked handled.
+    ''' numbox 3 means a 3000 ms wait, then a capture. Enter returns False, so the key is not marked
+    ''' handled; other keys get the form's own handling, such as Tab moving the focus.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
 
@@ -455,6 +455,8 @@ Public Class Mainpage
                 preview.Hide()
                 noty.Visible = True
                 countdown.Start()
+            Case Else
+                Return MyBase.ProcessDialogKey(keyData)
         End Select
 
     End Function

@@ -399,6 +399,8 @@ Public Class preview
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
                 re()
+            Case Else
+                Return MyBase.ProcessDialogKey(keyData)
         End Select
     End Function
 
