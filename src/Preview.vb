@@ -78,27 +78,27 @@ Public Class preview
 
     End Sub
     Public Sub save()
-        Dim save_Renamer As New SaveFileDialog
+        Dim saveDialog As New SaveFileDialog
         Try
-            save_Renamer.Title = "Save image"
-            save_Renamer.FileName = "screenshot"
-            save_Renamer.Filter = "JPEG File (*.jpg*)|*.jpg|PNG File (*.png*)|*.png|BMP File (*.bmp*)|*.bmp|GIF File (*.gif*)|*.gif|TIFF File (*.tiff*)|*.tiff|All File (*.*)|*.*"
-            If (save_Renamer.ShowDialog() = DialogResult.OK) Then
+            saveDialog.Title = "Save image"
+            saveDialog.FileName = "screenshot"
+            saveDialog.Filter = "JPEG File (*.jpg*)|*.jpg|PNG File (*.png*)|*.png|BMP File (*.bmp*)|*.bmp|GIF File (*.gif*)|*.gif|TIFF File (*.tiff*)|*.tiff|All File (*.*)|*.*"
+            If (saveDialog.ShowDialog() = DialogResult.OK) Then
                 ' FilterIndex is 1-based and follows the order of the pairs in Filter. Reordering
                 ' the filter string means renumbering these branches. The "All File" entry always
                 ' writes PNG, whatever extension is typed.
-                If save_Renamer.FilterIndex = 1 Then
-                    SaveJPGWithCompressionSetting(screenpic.Image, save_Renamer.FileName, 100)
-                ElseIf save_Renamer.FilterIndex = 2 Then
-                    screenpic.Image.Save(save_Renamer.FileName, Imaging.ImageFormat.Png)
-                ElseIf save_Renamer.FilterIndex = 3 Then
-                    screenpic.Image.Save(save_Renamer.FileName, Imaging.ImageFormat.Bmp)
-                ElseIf save_Renamer.FilterIndex = 4 Then
-                    screenpic.Image.Save(save_Renamer.FileName, Imaging.ImageFormat.Gif)
-                ElseIf save_Renamer.FilterIndex = 5 Then
-                    screenpic.Image.Save(save_Renamer.FileName, Imaging.ImageFormat.Tiff)
-                ElseIf save_Renamer.FilterIndex = 6 Then
-                    screenpic.Image.Save(save_Renamer.FileName, Imaging.ImageFormat.Png)
+                If saveDialog.FilterIndex = 1 Then
+                    SaveJPGWithCompressionSetting(screenpic.Image, saveDialog.FileName, 100)
+                ElseIf saveDialog.FilterIndex = 2 Then
+                    screenpic.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Png)
+                ElseIf saveDialog.FilterIndex = 3 Then
+                    screenpic.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Bmp)
+                ElseIf saveDialog.FilterIndex = 4 Then
+                    screenpic.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Gif)
+                ElseIf saveDialog.FilterIndex = 5 Then
+                    screenpic.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Tiff)
+                ElseIf saveDialog.FilterIndex = 6 Then
+                    screenpic.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Png)
                 End If
                 ' Reached only after the dialog returns OK and the write does not throw. If Save
                 ' throws, this line is skipped, the picture still counts as unsaved and the error
