@@ -70,11 +70,11 @@ Public Class setting
                 reader.Close()
                 ' Compared by their numbers, with no line break around the server text.
                 If New Version(newversion.Trim()) > New Version(currentversion) Then
-                    If MsgBox("The new version of Light Shutter is available. Do you want to update now?", 4, "Light Shutter: Updater") = MsgBoxResult.Yes Then
+                    If MsgBox("The new version of Light Shutter is available. Do you want to update now?", MsgBoxStyle.YesNo, "Light Shutter: Updater") = MsgBoxResult.Yes Then
                         Process.Start("http://devstudio.example/p/light-shutter.html")
                     End If
                 Else
-                    MsgBox("You already use the latest version now. Thanks for keeping up-to-date!", 64, "Light Shutter: Updater")
+                    MsgBox("You already use the latest version now. Thanks for keeping up-to-date!", MsgBoxStyle.Information, "Light Shutter: Updater")
                 End If
             Catch ex As Exception
                 MsgBox("Could not check for updates. " & ex.Message, MsgBoxStyle.Exclamation, "Light Shutter: Updater")
