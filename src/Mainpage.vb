@@ -361,13 +361,13 @@ Public Class Mainpage
 
     End Sub
     ''' <summary>
-    ''' KEY_ALT is MOD_ALT, and _HOTKEY is the WM_HOTKEY message number.
+    ''' KEY_ALT is MOD_ALT, and WM_HOTKEY is the number of the hotkey message.
     ''' </summary>
     Public Const KEY_ALT = &H1
-    Public Const _HOTKEY = &H312
+    Public Const WM_HOTKEY = &H312
     Protected Overrides Sub WndProc(ByRef m As Message)
         Try
-            If m.Msg = _HOTKEY Then
+            If m.Msg = WM_HOTKEY Then
                 ' For WM_HOTKEY, WParam carries the id given to RegisterHotKey.
                 Dim intKeyCode As IntPtr = m.WParam
                 Select Case intKeyCode.ToString()
