@@ -350,11 +350,10 @@ Public Class Mainpage
         ' that.
         modern_ads.ShowDialog()
 
-        Dim result As Integer
         ' Id 1 must match the "1" case in WndProc and the id passed to UnregisterHotKey. Asc("Q")
-        ' is 81, the virtual-key code for Q. A return of 0 means the registration failed, for
-        ' example when another program already holds Alt+Q.
-        result = RegisterHotKey(Me.Handle, 1, KEY_ALT, Asc("Q"))
+        ' is 81, the virtual-key code for Q. The return, 0 when the registration fails, for example
+        ' when another program already holds Alt+Q, is not checked.
+        RegisterHotKey(Me.Handle, 1, KEY_ALT, Asc("Q"))
         If My.Settings.autoupdate = "True" Then
             CheckForUpdates()
         End If
@@ -369,8 +368,7 @@ Public Class Mainpage
         Try
             If m.Msg = WM_HOTKEY Then
                 ' For WM_HOTKEY, WParam carries the id given to RegisterHotKey.
-                Dim intKeyCode As IntPtr = m.WParam
-                Select Case intKeyCode.ToString()
+                Select Case m.WParam.ToString()
                     Case "1"
                         ' The hotkey captures at once, with no countdown and without hiding this
                         ' window.
@@ -551,11 +549,10 @@ Public Class Mainpage
     End Sub
 
     Private Sub Mainpage_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim result As Integer
         ' This releases the id 1 hotkey registered in Mainpage_Load. It has to run while Handle is
         ' still valid. The tray icon is hidden too, as Mono cannot remove a shown one once it has
         ' closed its connection to the display.
-        result = UnregisterHotKey(Me.Handle, 1)
+        UnregisterHotKey(Me.Handle, 1)
         noty.Visible = False
     End Sub
 #End Region
