@@ -476,7 +476,7 @@ Public Class Mainpage
     Private Sub bloggerbutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bloggerbutt.Click
         Process.Start("https://blog.example")
     End Sub
-    Private Sub Gplusbutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles twitterbutt.Click
+    Private Sub twitterbutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles twitterbutt.Click
         Process.Start("https://twitter.com/exampledev")
     End Sub
 
