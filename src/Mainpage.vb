@@ -106,12 +106,12 @@ Public Class Mainpage
     End Sub
 
     ''' <summary>
-    ''' time and max count tenths of a second; a is a scratch Double shared by all the numbox
-    ''' handlers.
+    ''' time and max count tenths of a second; seconds is a scratch Double shared by all the
+    ''' numbox handlers.
     ''' </summary>
     Dim time As Integer
     Dim max As Integer
-    Dim a As Double
+    Dim seconds As Double
     ''' <summary>
     ''' Text that cannot convert to Double is treated as "0", so the capture happens on the first
     ''' tick.
@@ -119,10 +119,10 @@ Public Class Mainpage
     Public Sub cap(ByVal tm As String)
         'check for number
         Try
-            a = tm
+            seconds = tm
         Catch ex As Exception
             tm = "0"
-            a = tm
+            seconds = tm
         End Try
         If tm = "0" Then
             max = 0
@@ -134,7 +134,7 @@ Public Class Mainpage
             Try
                 ' Seconds become tenths, so 2.5 gives 25. A value too large for Integer throws;
                 ' the messages are shown and no countdown starts.
-                max = (a * 10)
+                max = (seconds * 10)
                 time = max
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -224,50 +224,50 @@ Public Class Mainpage
     End Sub
     Private Sub nextbutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles nextbutt.Click
         Try
-            a = numbox.Text
+            seconds = numbox.Text
         Catch ex As Exception
             numbox.Text = "0"
-            a = numbox.Text
+            seconds = numbox.Text
         End Try
         ' The step keeps fractions, so 2.5 becomes 3.5.
-        numbox.Text = a + 1
+        numbox.Text = seconds + 1
     End Sub
 
     Private Sub backbutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles backbutt.Click
         Try
-            a = numbox.Text
+            seconds = numbox.Text
         Catch ex As Exception
             numbox.Text = "0"
-            a = numbox.Text
+            seconds = numbox.Text
         End Try
         ' Values at or below zero stay at "0". A value between 0 and 1 steps below zero, and
         ' numbox_TextChanged then resets it to "0".
-        If a < 0 Or a = 0 Then
+        If seconds < 0 Or seconds = 0 Then
             numbox.Text = "0"
         Else
-            numbox.Text = a - 1
+            numbox.Text = seconds - 1
         End If
 
     End Sub
     Private Sub numbox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles numbox.KeyDown
         If e.KeyCode = Keys.Left Then
             Try
-                a = numbox.Text
+                seconds = numbox.Text
             Catch ex As Exception
                 numbox.Text = "0"
-                a = numbox.Text
+                seconds = numbox.Text
             End Try
 
-            If a < 0 Or a = 0 Then
+            If seconds < 0 Or seconds = 0 Then
                 numbox.Text = "0"
             Else
-                numbox.Text = a - 1
+                numbox.Text = seconds - 1
             End If
         ElseIf e.KeyCode = Keys.Right Then
             ' Val reads the leading number and yields 0 for non-numeric text, so this path needs
             ' no Try.
-            a = Val(numbox.Text)
-            numbox.Text = a + 1
+            seconds = Val(numbox.Text)
+            numbox.Text = seconds + 1
         End If
     End Sub
     ''' <summary>
@@ -278,12 +278,12 @@ Public Class Mainpage
         Try
             Try
                 ' Empty or non-numeric text fails the conversion and is replaced with "0".
-                a = numbox.Text
+                seconds = numbox.Text
             Catch ex As Exception
                 numbox.Text = "0"
-                a = numbox.Text
+                seconds = numbox.Text
             End Try
-            If a < 0 Or a = 0 Then
+            If seconds < 0 Or seconds = 0 Then
                 numbox.Text = "0"
             End If
         Catch
@@ -295,25 +295,25 @@ Public Class Mainpage
     ''' </summary>
     Private Sub nextbutt_DoubleClick(sender As System.Object, e As System.EventArgs) Handles nextbutt.DoubleClick
         Try
-            a = numbox.Text
+            seconds = numbox.Text
         Catch ex As Exception
             numbox.Text = "0"
-            a = numbox.Text
+            seconds = numbox.Text
         End Try
-        numbox.Text = a + 1
+        numbox.Text = seconds + 1
     End Sub
 
     Private Sub backbutt_DoubleClick(sender As System.Object, e As System.EventArgs) Handles backbutt.DoubleClick
         Try
-            a = numbox.Text
+            seconds = numbox.Text
         Catch ex As Exception
             numbox.Text = "0"
-            a = numbox.Text
+            seconds = numbox.Text
         End Try
-        If a < 0 Or a = 0 Then
+        If seconds < 0 Or seconds = 0 Then
             numbox.Text = "0"
         Else
-            numbox.Text = a - 1
+            numbox.Text = seconds - 1
         End If
     End Sub
     Private Sub backbutt_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles backbutt.MouseDown
@@ -437,17 +437,17 @@ Public Class Mainpage
         Select Case keyData
             Case Keys.Enter
                 Try
-                    a = numbox.Text
+                    seconds = numbox.Text
                 Catch ex As Exception
                     numbox.Text = "0"
-                    a = numbox.Text
+                    seconds = numbox.Text
                 End Try
                 If numbox.Text = "0" Then
                     ' A "0" entry uses a 100 ms tick, since a computed Interval of 0 is not
                     ' allowed.
                     countdown.Interval = 100
                 Else
-                    countdown.Interval = (a * 1000)
+                    countdown.Interval = (seconds * 1000)
                 End If
                 Me.Hide()
                 preview.Hide()
