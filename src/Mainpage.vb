@@ -168,7 +168,7 @@ Public Class Mainpage
             preview.Show()
             preview.screenpic.Image = (b)
             ' A new capture counts as unsaved, even in a preview whose last picture was saved.
-            preview.re()
+            preview.refit()
             preview.Focus()
             ' Any failure here, including ActiveForm being Nothing when no form of the app is
             ' active, is swallowed without a message.

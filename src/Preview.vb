@@ -27,7 +27,7 @@ Public Class preview
     Dim cropHeight As Integer
     ''' <summary>
     ''' 0 means not saved since the capture or the last edit. save() sets it to 1, and each edit,
-    ''' through re(), back to 0.
+    ''' through refit(), back to 0.
     ''' </summary>
     Dim savecheck As Integer = 0
     ''' <summary>
@@ -69,7 +69,7 @@ Public Class preview
     ''' 800x600 shot becomes 600x800 and the box must follow for the area panel's scrollbars to
     ''' cover it. The changed picture counts as unsaved.
     ''' </summary>
-    Public Sub re()
+    Public Sub refit()
         savecheck = 0
         screenpic.Refresh()
         screenpic.Width = screenpic.Image.Width
@@ -127,10 +127,10 @@ Public Class preview
                 Dim gph As Graphics = Graphics.FromImage(cropBitmap) 'creating the new graphics
                 ' Copies the source rectangle to 0,0 of the new bitmap. A drag from (50,40) to
                 ' (250,140) gives a 200x100 bitmap of that region. Mouse coordinates equal image
-                ' pixels only because re() keeps the box at the image size.
+                ' pixels only because refit() keeps the box at the image size.
                 gph.DrawImage(bmp, 0, 0, cropArea, GraphicsUnit.Pixel) 'drawing the fragment and sending it to the new bitmap
                 screenpic.Image = cropBitmap 'loading the new img
-                re()
+                refit()
             End If
         Catch ex As Exception
         End Try
@@ -163,7 +163,7 @@ Public Class preview
 
     Private Sub rotatebutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rotatebutt.Click
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
-        re()
+        refit()
     End Sub
 
     ''' <summary>
@@ -172,7 +172,7 @@ Public Class preview
     ''' </summary>
     Private Sub rotatebutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rotatebutt.DoubleClick
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
-        re()
+        refit()
     End Sub
 
     Private Sub flipbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipHbutt.Click
@@ -180,7 +180,7 @@ Public Class preview
         ' been shown. Turning 270° and then 90° with a flip of X gives a horizontal flip.
         screenpic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
-        re()
+        refit()
     End Sub
 
     Private Sub screenpic_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles screenpic.DoubleClick
@@ -261,7 +261,7 @@ Public Class preview
     Private Sub flipbutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipHbutt.DoubleClick
         screenpic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
-        re()
+        refit()
     End Sub
 
     Private Sub savebutt_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles savebutt.MouseDown
@@ -351,13 +351,13 @@ Public Class preview
         ' Turning 90° twice and then flipping X gives a vertical flip.
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
-        re()
+        refit()
     End Sub
 
     Private Sub flipVbutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flipVbutt.DoubleClick
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
-        re()
+        refit()
     End Sub
 
     Private Sub flipVbutt_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles flipVbutt.MouseDown
@@ -390,15 +390,15 @@ Public Class preview
                 crop()
             Case Keys.Shift Or Keys.R
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
-                re()
+                refit()
             Case Keys.Shift Or Keys.H
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
-                re()
+                refit()
             Case Keys.Shift Or Keys.V
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
                 screenpic.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
-                re()
+                refit()
             Case Else
                 Return MyBase.ProcessDialogKey(keyData)
         End Select
